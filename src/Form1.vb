@@ -8,8 +8,7 @@ Public Class Form1
     ''' Runs on every edit, so txtHtml always matches the current URL.
     ''' </summary>
     Private Sub txtUrl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUrl.TextChanged
-        ' Chr(34) is a double quote, so "a.png" gives <img src="a.png">; an empty box gives <img
-        ' src="">.
+        ' Chr(34) is a double quote, so "a.png" gives <img src="a.png">; an empty box gives <img src="">.
         txtHtml.Text = "<img src=" & Chr(34) & txtUrl.Text & Chr(34) & ">"
     End Sub
 
